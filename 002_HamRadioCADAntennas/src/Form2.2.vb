@@ -1,7 +1,7 @@
 Partial Public Class Form2
 	Inherits System.Windows.Forms.Form
 
-    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Antenna design results"
 
         ' Any error raised by LoadFile jumps to L0. A successful load also falls through to L0
