@@ -60,34 +60,33 @@ Partial Public Class Form2
         XL3.Text = xl3formula
         XL4.Text = xl4formula
 
-        ' The ERP rows read XL1 to XL4 back from label text, so the XL labels must be written
-        ' first. The figure therefore uses the truncated shown value, and Val takes only a period
-        ' as decimal point. With XL1 = 118 at 100 MHz, vp = 1.2421 and PowerWatts = 0.030858, so
+        ' The ERP rows use the truncated XL figures as shown, whatever the culture writes as
+        ' decimal point. With XL1 = 118 at 100 MHz, vp = 1.2421 and PowerWatts = 0.030858, so
         ' 10 · log10(0.030858 / 0.5) = -12.096.
-        Dim vp As Double = (Val(XL1.Text) / 475) * 5
+        Dim vp As Double = (xl1formula / 475) * 5
         Dim PowerWatts As Double = (vp ^ 2) / 50
         ' Int floors toward negative infinity, so -12.096 shows as -12.10, not -12.09. An XL of 0
         ' makes PowerWatts 0, and Log10(0) is negative infinity.
         Wave1_erp.Text = Int((10 * Math.Log10(PowerWatts / 0.5)) * 100) / 100
 
-        vp = (Val(XL2.Text) / 475) * 5
+        vp = (xl2formula / 475) * 5
         PowerWatts = (vp ^ 2) / 50
         Wave2_erp.Text = Int((10 * Math.Log10(PowerWatts / 0.5)) * 100) / 100
 
-        vp = (Val(XL3.Text) / 475) * 5
+        vp = (xl3formula / 475) * 5
         PowerWatts = (vp ^ 2) / 50
         Wave3_erp.Text = Int((10 * Math.Log10(PowerWatts / 0.5)) * 100) / 100
 
-        vp = (Val(XL4.Text) / 475) * 5
+        vp = (xl4formula / 475) * 5
         PowerWatts = (vp ^ 2) / 50
         Wave4_erp.Text = Int((10 * Math.Log10(PowerWatts / 0.5)) * 100) / 100
 
         ' This is the magnitude of 50 Ω in series with XL. XL = 118 gives sqrt(13924 + 2500) =
         ' 128.16.
-        Dim impedance1 As Double = Math.Sqrt((Val(XL1.Text) * Val(XL1.Text)) + (50 * 50))
-        Dim impedance2 As Double = Math.Sqrt((Val(XL2.Text) * Val(XL2.Text)) + (50 * 50))
-        Dim impedance3 As Double = Math.Sqrt((Val(XL3.Text) * Val(XL3.Text)) + (50 * 50))
-        Dim impedance4 As Double = Math.Sqrt((Val(XL4.Text) * Val(XL4.Text)) + (50 * 50))
+        Dim impedance1 As Double = Math.Sqrt((xl1formula * xl1formula) + (50 * 50))
+        Dim impedance2 As Double = Math.Sqrt((xl2formula * xl2formula) + (50 * 50))
+        Dim impedance3 As Double = Math.Sqrt((xl3formula * xl3formula) + (50 * 50))
+        Dim impedance4 As Double = Math.Sqrt((xl4formula * xl4formula) + (50 * 50))
 
         ' This uses the impedance magnitude, not XL alone, giving the capacitance with that
         ' reactance at the entered frequency. 1 / (6.28 · 128.16 · 1e8) = 1.2425e-11 F, shown as

@@ -87,7 +87,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub thirddirdynamic_Click(sender As Object, e As EventArgs) Handles thirddirlength.Click
+    Private Sub thirddirdynamic_Click(sender As Object, e As EventArgs) Handles thirddirdynamic.Click
 
     End Sub
 
