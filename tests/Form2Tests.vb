@@ -33,7 +33,7 @@ Public Class Form2Tests
             Assert.Equal({"0.75", "1.5", "3", "0.3157"}, {shown("Sum1"), shown("Sum2"), shown("Sum3"), shown("Sum4")})
             Assert.Equal("0.0795", shown("WireInd4"))
             Assert.Equal({"118", "49.9"}, {shown("XL1"), shown("XL4")})
-            ' The ERP reads XL1 back from its label and floors -12.096 toward negative infinity.
+            ' The ERP floors -12.096 toward negative infinity.
             Assert.Equal("-12.1", shown("Wave1_erp"))
             Assert.Equal({"12.4", "0.204", "204.07"}, {shown("cap1"), shown("inductance1"), shown("inductance1nH")})
             Assert.Equal({"0.63", "0.159", "-7.52"}, {shown("fifty"), shown("fiftydipoleInd"), shown("fiftyERP")})
