@@ -26,18 +26,17 @@ Partial Public Class Form2
         Sum3.Text = wave3
         Sum4.Text = wave4
 
-        ' Despite the name, this holds length times 0.000000252, and later lines use it as an
-        ' inductance in henries. At 100 MHz, 0.75 gives 1.89e-7, shown as 0.189 after the micro
-        ' scaling.
-        Dim wave1meters As Double = wave1 * 0.000000252
-        Dim wave2meters As Double = wave2 * 0.000000252
-        Dim wave3meters As Double = wave3 * 0.000000252
-        Dim wave4meters As Double = wave4 * 0.000000252
+        ' Length times 0.000000252 is the wire's inductance in henries. At 100 MHz, 0.75 gives
+        ' 1.89e-7, shown as 0.189 after the micro scaling.
+        Dim wave1inductance As Double = wave1 * 0.000000252
+        Dim wave2inductance As Double = wave2 * 0.000000252
+        Dim wave3inductance As Double = wave3 * 0.000000252
+        Dim wave4inductance As Double = wave4 * 0.000000252
 
-        Dim wave1micro As Double = wave1meters * 1000000
-        Dim wave2micro As Double = wave2meters * 1000000
-        Dim wave3micro As Double = wave3meters * 1000000
-        Dim wave4micro As Double = wave4meters * 1000000
+        Dim wave1micro As Double = wave1inductance * 1000000
+        Dim wave2micro As Double = wave2inductance * 1000000
+        Dim wave3micro As Double = wave3inductance * 1000000
+        Dim wave4micro As Double = wave4inductance * 1000000
 
         Dim wave1microresult As Double = Int(wave1micro * 1000) / 1000
         Dim wave2microresult As Double = Int(wave2micro * 1000) / 1000
@@ -50,10 +49,10 @@ Partial Public Class Form2
 
         ' 6.28 approximates 2π in XL = 2πfL, with MHz scaled to Hz. XL1 to XL3 are cut to whole
         ' ohms and XL4 to tenths. At 100 MHz XL1 = Int(118.69) = 118 and XL4 = 49.9.
-        Dim xl1formula As Double = Int(6.28 * wave1meters * Val(freq1.Text) * 1000000 * 1)
-        Dim xl2formula As Double = Int(6.28 * wave2meters * Val(freq1.Text) * 1000000 * 1)
-        Dim xl3formula As Double = Int(6.28 * wave3meters * Val(freq1.Text) * 1000000 * 1)
-        Dim xl4formula As Double = Int(6.28 * wave4meters * Val(freq1.Text) * 1000000 * 10) / 10
+        Dim xl1formula As Double = Int(6.28 * wave1inductance * Val(freq1.Text) * 1000000 * 1)
+        Dim xl2formula As Double = Int(6.28 * wave2inductance * Val(freq1.Text) * 1000000 * 1)
+        Dim xl3formula As Double = Int(6.28 * wave3inductance * Val(freq1.Text) * 1000000 * 1)
+        Dim xl4formula As Double = Int(6.28 * wave4inductance * Val(freq1.Text) * 1000000 * 10) / 10
 
         XL1.Text = xl1formula
         XL2.Text = xl2formula
@@ -288,13 +287,11 @@ Partial Public Class Form2
         'First Director Start
 
 
-        Dim Firstdirlength As Double = 0.19814947368421050587570621468653 * wave3
+        Dim firstDirLengthResult As Double = 0.19814947368421050587570621468653 * wave3
 
-        ' Me. is required here: VB names ignore case, so the local Firstdirlength would otherwise
-        ' shadow the firstDirLength label.
-        Me.firstDirLength.Text = Int(Firstdirlength * 10000) / 10000 'First Dir side length
+        firstDirLength.Text = Int(firstDirLengthResult * 10000) / 10000 'First Dir side length
 
-        Dim firstdirinductance As Double = Firstdirlength * 0.000000252
+        Dim firstdirinductance As Double = firstDirLengthResult * 0.000000252
 
         firstdirectorInd.Text = Int(firstdirinductance * 1000000 * 10000) / 10000 'First Dir inductance
 
@@ -491,7 +488,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Results update only when calbtn is clicked; typing in freq1 runs only this empty handler.
     ''' </summary>
-    Private Sub Num1_TextChanged(sender As Object, e As EventArgs) Handles freq1.TextChanged
+    Private Sub freq1_TextChanged(sender As Object, e As EventArgs) Handles freq1.TextChanged
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click

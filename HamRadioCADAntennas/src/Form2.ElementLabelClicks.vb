@@ -119,11 +119,7 @@ Partial Public Class Form2
 
     End Sub
 
-    ''' <summary>
-    ''' This is bound to Wave3_erp by its Handles clause. The method name does not decide which
-    ''' control raises the event.
-    ''' </summary>
-    Private Sub Label140_Click(sender As Object, e As EventArgs) Handles Wave3_erp.Click
+    Private Sub Wave3_erp_Click(sender As Object, e As EventArgs) Handles Wave3_erp.Click
 
     End Sub
 

@@ -18,12 +18,12 @@ Public Class Form1
 
         Dim freq As Double
         Dim wl As Double
-        Dim wl_2 As Double
-        Dim und_wl_2 As Double
+        Dim wl_ind As Double
+        Dim wl_shown As Double
         Dim qwl_ind As Double
 
-        Dim pii As Double
-        Dim cap_qwl_ind As Double
+        Dim angle As Double
+        Dim qwl_length As Double
 
         Dim cap_d1 As Double
         Dim cap_d2 As Double
@@ -44,69 +44,68 @@ Public Class Form1
         wl = Int(300 / freq * 100) / 100
         ' 0.3 × wavelength, shown as the full-wave inductance and kept in cap_d1 for the first
         ' coil row. Example: 21.12 gives 6.336.
-        wl_2 = Int((wl * 0.3 * 10000)) / 10000
+        wl_ind = Int((wl * 0.3 * 10000)) / 10000
         ' The shown wavelength is recomputed to four decimals from freq, so it differs from wl:
         ' 21.1267 against 21.12 at 14.2 MHz.
-        und_wl_2 = Int(300 / freq * 10000) / 10000
-        cap_d1 = wl_2
+        wl_shown = Int(300 / freq * 10000) / 10000
+        cap_d1 = wl_ind
 
-        TextBox2.Text = und_wl_2 & " metres @ " & freq & " MHz @ ind = " & wl_2 & " uH @ full wave length"
+        TextBox2.Text = wl_shown & " metres @ " & freq & " MHz @ ind = " & wl_ind & " uH @ full wave length"
 
-        ' pii is an angle in degrees here, not pi. atan(4) gives 75.963 once truncated to three
-        ' decimals.
-        pii = Math.Atan(4) * (180 / Math.PI)
+        ' The angle is in degrees. atan(4) gives 75.963 once truncated to three decimals.
+        angle = Math.Atan(4) * (180 / Math.PI)
         ' Element length is a fixed fraction of wl, truncated to four decimals, and inductance is
         ' 0.3 × that length. Example: 21.12 gives 7.4761 m and 2.2428 uH. Each element below
         ' repeats this with its own angle and fraction.
-        cap_qwl_ind = Int(((0.35398230088495575) * wl * 10000)) / 10000
+        qwl_length = Int(((0.35398230088495575) * wl * 10000)) / 10000
         qwl_ind = Int((((0.35398230088495575) * wl * 0.3) * 10000)) / 10000
         cap_d2 = qwl_ind
 
-        TextBox3.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m  @ ind = " & qwl_ind & " uH"
+        TextBox3.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m  @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(2) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.17699115044247787) * wl * 10000)) / 10000
+        angle = Math.Atan(2) * (180 / Math.PI)
+        qwl_length = Int(((0.17699115044247787) * wl * 10000)) / 10000
         qwl_ind = Int((((0.17699115044247787) * wl * 0.3) * 10000)) / 10000
         ' ind_d1 to ind_d6 keep the dipole and director inductances in row order for the coil
         ' section.
         ind_d1 = qwl_ind
 
-        TextBox4.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox4.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(1.8824) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.16654867256637168) * wl * 10000)) / 10000
+        angle = Math.Atan(1.8824) * (180 / Math.PI)
+        qwl_length = Int(((0.16654867256637168) * wl * 10000)) / 10000
         qwl_ind = Int((((0.16654867256637168) * wl * 0.3) * 10000)) / 10000
         ind_d2 = qwl_ind
 
-        TextBox5.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox5.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(1.8286000000000002) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.1617699115044248) * wl * 10000)) / 10000
+        angle = Math.Atan(1.8286000000000002) * (180 / Math.PI)
+        qwl_length = Int(((0.1617699115044248) * wl * 10000)) / 10000
         qwl_ind = Int((((0.1617699115044248) * wl * 0.3) * 10000)) / 10000
         ind_d3 = qwl_ind
 
-        TextBox6.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox6.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(1.8028) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.15946902654867257) * wl * 10000)) / 10000
+        angle = Math.Atan(1.8028) * (180 / Math.PI)
+        qwl_length = Int(((0.15946902654867257) * wl * 10000)) / 10000
         qwl_ind = Int((((0.15946902654867257) * wl * 0.3) * 10000)) / 10000
         ind_d4 = qwl_ind
 
-        TextBox7.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox7.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(1.7902) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.1584070796460177) * wl * 10000)) / 10000
+        angle = Math.Atan(1.7902) * (180 / Math.PI)
+        qwl_length = Int(((0.1584070796460177) * wl * 10000)) / 10000
         qwl_ind = Int((((0.1584070796460177) * wl * 0.3) * 10000)) / 10000
         ind_d5 = qwl_ind
 
-        TextBox8.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox8.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
-        pii = Math.Atan(1.784) * (180 / Math.PI)
-        cap_qwl_ind = Int(((0.15787610619469028) * wl * 10000)) / 10000
+        angle = Math.Atan(1.784) * (180 / Math.PI)
+        qwl_length = Int(((0.15787610619469028) * wl * 10000)) / 10000
         qwl_ind = Int((((0.15787610619469028) * wl * 0.3) * 10000)) / 10000
         ind_d6 = qwl_ind
 
-        TextBox9.Text = "50 ohms @ " & Int(((pii) * 1000)) / 1000 & " degrees @ length " & cap_qwl_ind & " m @ ind = " & qwl_ind & " uH"
+        TextBox9.Text = "50 ohms @ " & Int(((angle) * 1000)) / 1000 & " degrees @ length " & qwl_length & " m @ ind = " & qwl_ind & " uH"
 
         '================================================================================= calc coil length and numbers of turns for given dia in mm
 
@@ -114,7 +113,7 @@ Public Class Form1
         Dim coil_d As Double
         Dim coil_nl As Double
         Dim coil_dd As Double
-        Dim coil_da As Double
+        Dim coil_turns As Double
         Dim coil_ar As Double
 
         ' Val reads these as 0 when empty or non-numeric.
@@ -133,25 +132,25 @@ Public Class Form1
         ' Example: L 2.2368, d 20, l 30 gives about 14.77.
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
         ' A diameter of 0 gives Infinity or NaN here, not an exception.
-        coil_da = ((coil_dd) / coil_d)
+        coil_turns = ((coil_dd) / coil_d)
 
         ' The fraction of a turn is cut to hundredths first, so the arc moves in 3.6 degree steps.
         ' Example: 14.767 gives 0.76, shown as 14 turns at about 273.6 degrees.
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
         '10th mm convert to cal mm for coil number and 1/100 of mm to 1/1000 for degrees
-        TextBox10.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox10.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_r = cap_d2
 
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
+        coil_turns = ((coil_dd) / coil_d)
 
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox11.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox11.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         'lumped load coil code for inductornce in uH to .xxx resonace frwqueny in MHz = > KHz
         Dim cap_fi As Double
@@ -173,10 +172,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox12.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox12.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
@@ -188,10 +187,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox13.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox13.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
@@ -203,10 +202,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox14.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox14.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
@@ -218,10 +217,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox15.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox15.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
@@ -233,10 +232,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox16.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox16.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
@@ -248,10 +247,10 @@ Public Class Form1
         coil_nl = cap_r - 0.006
 
         coil_dd = (10 * Math.Sqrt(5 * coil_nl * ((0.9 * coil_d) + (2 * coil_l))))
-        coil_da = ((coil_dd) / coil_d)
-        coil_ar = ((Int(coil_da * 100) / 100)) - (Int(coil_da * 1) / 1)
+        coil_turns = ((coil_dd) / coil_d)
+        coil_ar = ((Int(coil_turns * 100) / 100)) - (Int(coil_turns * 1) / 1)
 
-        TextBox17.Text = (Int(coil_da * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
+        TextBox17.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
         cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
