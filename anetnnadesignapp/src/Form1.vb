@@ -162,7 +162,7 @@ Public Class Form1
         cap_ind = cap_r
         ' Frequency at which the coil's reactance 2·pi·f·L equals 50 ohms. L in uH gives MHz,
         ' which is multiplied by 1000 and truncated to whole kHz. Example: L 2.2428 gives 3548.
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox19.Text = cap_fi
 
@@ -178,7 +178,7 @@ Public Class Form1
         TextBox12.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox20.Text = cap_fi
 
@@ -193,7 +193,7 @@ Public Class Form1
         TextBox13.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox21.Text = cap_fi
 
@@ -208,7 +208,7 @@ Public Class Form1
         TextBox14.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox22.Text = cap_fi
 
@@ -223,7 +223,7 @@ Public Class Form1
         TextBox15.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox23.Text = cap_fi
 
@@ -238,7 +238,7 @@ Public Class Form1
         TextBox16.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox24.Text = cap_fi
 
@@ -253,7 +253,7 @@ Public Class Form1
         TextBox17.Text = (Int(coil_turns * 1) / 1) & " turns @ arc of " & Int(coil_ar * 360 * 10) / 10 & " degrees"
 
         cap_ind = cap_r
-        cap_fi = Int((50 / (6.283185307179586 * cap_ind)) * (1000))
+        cap_fi = Int((50 / (2 * Math.PI * cap_ind)) * (1000))
 
         TextBox25.Text = cap_fi
 
