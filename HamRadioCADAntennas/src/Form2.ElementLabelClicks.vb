@@ -2,11 +2,6 @@ Partial Public Class Form2
     Inherits Form
 
 
-    ''' <summary>
-    ''' Each Handles clause requires the named control to be a WithEvents field of this class, so
-    ''' renaming or removing a control stops its handler from compiling. With empty bodies, clicking
-    ''' a result label changes nothing.
-    ''' </summary>
     Private Sub SixhundredCross_Click(sender As Object, e As EventArgs) Handles sixhundredCross.Click
 
     End Sub

@@ -27,10 +27,6 @@ Partial Public Class Form2
     ''' one plain text field the user types into.
     ''' </summary>
     Friend WithEvents freq1 As TextBox
-    ''' <summary>
-    ''' calbtn and clear_btn are WithEvents, so their Click events can be handled through a Handles
-    ''' clause instead of AddHandler.
-    ''' </summary>
     Friend WithEvents calbtn As Button
     Friend WithEvents clear_btn As Button
     Friend WithEvents Sum1 As Label
@@ -38,16 +34,8 @@ Partial Public Class Form2
     Friend WithEvents Label1 As Label
     Friend WithEvents Label141 As Label
     Friend WithEvents Label142 As Label
-    ''' <summary>
-    ''' RichTextBox4 is the only RichTextBox in this class; its suffix does not mean others with
-    ''' lower numbers exist here.
-    ''' </summary>
     Friend WithEvents RichTextBox4 As RichTextBox
 
-    ''' <summary>
-    ''' Dim in a class body declares a Private field, so only members of Form2 can reach it, and it
-    ''' holds Nothing until something assigns it.
-    ''' </summary>
     Dim data As String
 
 End Class
